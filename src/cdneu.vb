@@ -134,6 +134,25 @@ Partial Public Class cdneu
         End If
     End Sub
 
+    ''' <summary>
+    ''' Looks the disc in the chosen drive up at freedb on bgw1; the bar moves until bgw1 clears
+    ''' work. A found entry is shown on the AdvancedCD tab, where "Daten übernehmen" reads it.
+    ''' </summary>
+    Private Sub b_requ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        work = True
+        bgw1.RunWorkerAsync(freedb.GetMediaTOC(ts_cdr.Text))
+        Do While work
+            pb.Value = (pb.Value + 1) Mod pb.Maximum
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        pb.Value = 0
+        If freedb.MediaURL <> "" Then
+            TabControl1.SelectedTab = TabPage2
+            WebBrowser1.Navigate(freedb.MediaURL)
+        End If
+    End Sub
+
     Private Sub bgw1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgw1.DoWork
         Dim vtmp As Integer
         My.Application.DoEvents()

@@ -57,7 +57,7 @@ Public Class main
         SplashScreen.Show()
         Application.DoEvents()
         Threading.Thread.Sleep(4000)
-        SplashScreen.Close()
+        SplashScreen.Dispose()
     End Sub
     ''' <summary>
     ''' The splash worker starts first, so the splash shows while the licence dialog and the

@@ -1,0 +1,127 @@
+' Stand-in for the browser engine behind WebBrowser: Mono's control needs Gecko (libgluezilla),
+' which Debian does not ship. This plain control loads file: and http: addresses, shows the
+' page's text, keeps the back and forward history and prints the text.
+Imports System.Drawing.Printing
+Imports System.IO
+Imports System.Net
+Imports System.Text.RegularExpressions
+Imports System.Threading
+
+Namespace Global.System.Windows.Forms
+
+    Public Class WebBrowser
+        Inherits UserControl
+
+        Private ReadOnly view As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill, .BackColor = Color.White}
+        Private ReadOnly history As New List(Of Uri)
+        Private position As Integer = -1
+        Private printed As Integer
+
+        ''' <summary>The page's HTML; a plain-text document wrapped in PRE, line breaks as CR LF.</summary>
+        Public Property DocumentText As String = ""
+
+        Public Sub New()
+            Controls.Add(view)
+        End Sub
+
+        Public Property Url As Uri
+            Get
+                Return If(position < 0, Nothing, history(position))
+            End Get
+            Set(ByVal value As Uri)
+                Navigate(value.AbsoluteUri)
+            End Set
+        End Property
+
+        Public Sub Navigate(ByVal urlString As String)
+            Dim address As Uri = Nothing
+            If Not Uri.TryCreate(urlString, UriKind.Absolute, address) Then address = New Uri("http://" & urlString)
+            history.RemoveRange(position + 1, history.Count - position - 1)
+            history.Add(address)
+            position += 1
+            LoadPage(address)
+        End Sub
+
+        Public Function GoBack() As Boolean
+            If position < 1 Then Return False
+            position -= 1
+            LoadPage(history(position))
+            Return True
+        End Function
+
+        Public Function GoForward() As Boolean
+            If position >= history.Count - 1 Then Return False
+            position += 1
+            LoadPage(history(position))
+            Return True
+        End Function
+
+        Public Overrides Sub Refresh()
+            MyBase.Refresh()
+            If position >= 0 Then LoadPage(history(position))
+        End Sub
+
+        ''' <summary>Reads the page on a worker thread and shows it on the control's thread.</summary>
+        Private Sub LoadPage(ByVal address As Uri)
+            Dim context As SynchronizationContext = If(SynchronizationContext.Current, New SynchronizationContext())
+            ThreadPool.QueueUserWorkItem(
+                Sub()
+                    Dim page As String
+                    Try
+                        If address.IsFile Then
+                            page = File.ReadAllText(address.LocalPath)
+                        Else
+                            Using client As New WebClient()
+                                page = client.DownloadString(address)
+                            End Using
+                        End If
+                    Catch ex As Exception
+                        page = "Die Seite " & address.AbsoluteUri & " konnte nicht geladen werden." & vbLf & ex.Message
+                    End Try
+                    page = Regex.Replace(page, "\r?\n", vbCrLf)
+                    context.Post(Sub() ShowPage(address, page), Nothing)
+                End Sub)
+        End Sub
+
+        Private Sub ShowPage(ByVal address As Uri, ByVal page As String)
+            If position < 0 OrElse history(position) IsNot address Then Return
+            If page.TrimStart().StartsWith("<") Then
+                DocumentText = page
+                view.Text = WebUtility.HtmlDecode(Regex.Replace(page, "<[^>]*>", ""))
+            Else
+                DocumentText = "<PRE>" & page & "</PRE>"
+                view.Text = page
+            End If
+        End Sub
+
+        Public Sub ShowPrintDialog()
+            Using dialog As New PrintDialog()
+                dialog.Document = PageDocument()
+                If dialog.ShowDialog() = DialogResult.OK Then dialog.Document.Print()
+            End Using
+        End Sub
+
+        Public Sub ShowPrintPreviewDialog()
+            Using dialog As New PrintPreviewDialog()
+                dialog.Document = PageDocument()
+                dialog.ShowDialog()
+            End Using
+        End Sub
+
+        ''' <summary>Prints the page's text, as many pages as it needs.</summary>
+        Private Function PageDocument() As PrintDocument
+            Dim document As New PrintDocument()
+            AddHandler document.BeginPrint, Sub() printed = 0
+            AddHandler document.PrintPage,
+                Sub(sender As Object, e As PrintPageEventArgs)
+                    Dim rest As String = view.Text.Substring(printed)
+                    Dim chars, lines As Integer
+                    e.Graphics.MeasureString(rest, view.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, chars, lines)
+                    e.Graphics.DrawString(rest, view.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+                    printed += chars
+                    e.HasMorePages = printed < view.Text.Length
+                End Sub
+            Return document
+        End Function
+    End Class
+End Namespace
