@@ -45,14 +45,15 @@ Friend Module Program
                     handled.RemoveWhere(Function(f) Not f.Visible)
                     For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         If Not dialog.Modal OrElse Not dialog.Visible OrElse Not handled.Add(dialog) Then Continue For
+                        ' Posted, so that a dialog that the answer opens gets its turn too.
                         If dialog.GetType() Is messageBox Then
                             messages.Add(CStr(Field(dialog, "msgbox_text")))
                             Dim answer As String = If(messages.Count <= answers.Length, answers(messages.Count - 1), "OK")
-                            CType(Field(dialog, "buttons"), Button()).First(Function(b) b IsNot Nothing AndAlso b.Text = answer).PerformClick()
+                            dialog.BeginInvoke(New Action(AddressOf CType(Field(dialog, "buttons"), Button()).First(Function(b) b IsNot Nothing AndAlso b.Text = answer).PerformClick))
                         ElseIf TypeOf dialog Is lizenz Then
-                            CType(dialog, lizenz).OK_Button.PerformClick()
+                            dialog.BeginInvoke(New Action(AddressOf CType(dialog, lizenz).OK_Button.PerformClick))
                         Else
-                            respond(dialog)
+                            dialog.BeginInvoke(New Action(Sub() respond(dialog)))
                         End If
                     Next
                 End Sub

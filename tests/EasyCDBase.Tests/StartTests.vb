@@ -19,3 +19,62 @@ Public Class StartTests
         Assert.Equal(0, form.db.setdatabase(MySettings.Default.database))
     End Sub
 End Class
+
+''' <summary>The dialogs of the menu: licence, about, new catalogue, and a start without a catalogue.</summary>
+Public Class MenuTests
+    Implements IDisposable
+
+    Private ReadOnly form As main = StartMain(NewCatalogue())
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.main = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub LicenceFromTheMenuCanNoLongerBeDeclinedOnceAccepted()
+        Answering(Sub() form.m_lizenz.PerformClick(), Nothing)
+        Assert.False(Forms.lizenz.Cancel_Button.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProgramsNameAndVersionAndItsButtonClosesIt()
+        Dim shown As String = ""
+        Answering(Sub() form.m_about.PerformClick(),
+                  Sub(dialog)
+                      Dim info As about = CType(dialog, about)
+                      shown = info.Titel.Text & "|" & info.Version.Text & "|" & info.Copyright.Text
+                      info.OK_Button.PerformClick()
+                  End Sub)
+        Assert.Equal("EasyCDBase|Version 1.0.0.0|© Jan Beispiel" & vbCrLf & "- Freeware -", shown)
+        Assert.False(Forms.about.Visible)
+    End Sub
+
+    Private Function SaveNewCatalogue(ByVal file As String, ParamArray answers() As String) As List(Of String)
+        Return Answering(Sub() form.m_newdb.PerformClick(),
+                         Sub(dialog)
+                             Dim fields As Type = GetType(FileDialog)
+                             Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                             CType(fields.GetField("fileNameComboBox", flags).GetValue(form.Savenewdb), ComboBox).Text = file
+                             CType(fields.GetField("openSaveButton", flags).GetValue(form.Savenewdb), Button).PerformClick()
+                         End Sub, answers)
+    End Function
+
+    <Fact>
+    Public Sub NewCatalogueWritesTheEmptyDatabaseAndRefusesAnExistingFile()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "ecdb-" & Guid.NewGuid().ToString("N") & ".db")
+        Assert.Empty(SaveNewCatalogue(file))
+        Assert.Equal(Global.EasyCDBase.My.Resources.cdbase, IO.File.ReadAllBytes(file))
+        Dim messages As List(Of String) = SaveNewCatalogue(file, "OK")
+        Assert.Equal("Eine existierende Datei kann nicht überschrieben werden.", messages.Last())
+    End Sub
+
+    <Fact>
+    Public Sub StartWithoutACatalogueAsksAndLocksTheStripsWhenNoneIsChosen()
+        Forms.main = Nothing
+        Dim messages As List(Of String) = Nothing
+        MySettings.Default.database = ""
+        messages = Answering(Sub() Forms.main.Show(), Nothing, "No")
+        Assert.Equal({"Es wurde keine Datenbank ausgewählt. Wollen Sie eine Datenbank auswählen?"}, messages)
+        Assert.False(Forms.main.mainstrip.Enabled Or Forms.main.secstrip.Enabled)
+    End Sub
+End Class
