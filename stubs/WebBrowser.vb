@@ -102,6 +102,11 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Public Sub ShowPrintPreviewDialog()
+            ' Mono's preview needs an installed printer; without one it asks for it at each paint.
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                MessageBox.Show("Es ist kein Drucker installiert.", "Druckvorschau")
+                Return
+            End If
             Using dialog As New PrintPreviewDialog()
                 dialog.Document = PageDocument()
                 dialog.ShowDialog()

@@ -39,6 +39,7 @@ Friend Module Program
     Public Function Answering(ByVal action As Action, ByVal respond As Action(Of Form), ParamArray answers() As String) As List(Of String)
         Dim messages As New List(Of String)
         Dim handled As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
@@ -53,13 +54,21 @@ Friend Module Program
                         ElseIf TypeOf dialog Is lizenz Then
                             dialog.BeginInvoke(New Action(AddressOf CType(dialog, lizenz).OK_Button.PerformClick))
                         Else
-                            dialog.BeginInvoke(New Action(Sub() respond(dialog)))
+                            dialog.BeginInvoke(New Action(Sub()
+                                                              Try
+                                                                  respond(dialog)
+                                                              Catch ex As Exception
+                                                                  failure = ex
+                                                                  dialog.Close()
+                                                              End Try
+                                                          End Sub))
                         End If
                     Next
                 End Sub
             timer.Start()
             action()
         End Using
+        If failure IsNot Nothing Then Throw New Exception("A dialog's answer failed", failure)
         Return messages
     End Function
 
