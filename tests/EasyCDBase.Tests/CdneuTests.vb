@@ -57,7 +57,7 @@ Public Class CdneuTests
         Assert.Equal({"D:"}, cd.ts_cdr.Items.Cast(Of String)().ToArray())
         cd.b_requ.PerformClick()
         Assert.Same(cd.TabPage2, cd.TabControl1.SelectedTab)
-        WaitFor(Function() cd.WebBrowser1.DocumentText <> "")
+        WaitFor(Function() cd.WebBrowser1.DocumentText.Contains("DISCID="))
         cd.b_trenn.Text = "-"
         cd.b_read.PerformClick()
         Assert.Equal({"DiskID|08025603", "Interpret|Sampler", "Album|Hits & more", "Tracks|3", "Total Time|10:00", "Kategorie|", "Genre|Pop", "Jahr|1999"}, Rows(cd.lvcd))
