@@ -398,6 +398,7 @@ Partial Class cdneu
         '
         Me.b_wburl.Name = "b_wburl"
         Me.b_wburl.Size = New System.Drawing.Size(200, 31)
+        Me.b_wburl.TextBox.MinimumSize = New System.Drawing.Size(200, 0)
         Me.b_wburl.ToolTipText = "Adresseingabe"
         '
         'ToolStripSeparator2
@@ -583,7 +584,7 @@ Partial Class cdneu
         '
         Me.TableLayoutPanel4.ColumnCount = 1
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel4.Controls.Add(Me.lvcd, 2, 1)
+        Me.TableLayoutPanel4.Controls.Add(Me.lvcd, 0, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.TableLayoutPanel6, 0, 0)
         Me.TableLayoutPanel4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel4.Location = New System.Drawing.Point(0, 0)
@@ -758,6 +759,7 @@ Partial Class cdneu
         '
         Me.b_bem.Name = "b_bem"
         Me.b_bem.Size = New System.Drawing.Size(200, 31)
+        Me.b_bem.TextBox.MinimumSize = New System.Drawing.Size(200, 0)
         Me.b_bem.ToolTipText = "Bemerkung"
         '
         'b_dcd
