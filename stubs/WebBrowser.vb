@@ -87,7 +87,8 @@ Namespace Global.System.Windows.Forms
             If position < 0 OrElse history(position) IsNot address Then Return
             If page.TrimStart().StartsWith("<") Then
                 DocumentText = page
-                view.Text = WebUtility.HtmlDecode(Regex.Replace(page, "<[^>]*>", ""))
+                Dim lines As String = Regex.Replace(page, "<(br|/p|/h\d|/div|/li|/tr)\b[^>]*>", vbCrLf, RegexOptions.IgnoreCase)
+                view.Text = WebUtility.HtmlDecode(Regex.Replace(lines, "<[^>]*>", ""))
             Else
                 DocumentText = "<PRE>" & page & "</PRE>"
                 view.Text = page
