@@ -63,7 +63,8 @@ Public Class DatabaseTests
         Assert.StartsWith("Die CD ist kein Sampler.", messages(0))
         Assert.Equal("", Forms.cdneu.lvtitel.Items(0).SubItems(2).Text)
         Assert.True(Query("SELECT interpret FROM titel").Rows(0).IsNull(0))
-        Assert.Equal({"Die CD ist kein Sampler.", "-1"}, Write(Cd("0a0b0c0e", "Abba", "Queen"), "Cancel").Select(Function(m) m.Split(" "c).Take(5).Aggregate(Function(a, b) a & " " & b)).ToArray())
+        Assert.Equal("-1", Write(Cd("0a0b0c0e", "Abba", "Queen"), "Cancel").Last())
+        Assert.Equal(1L, Count("cd"))
     End Sub
 
     <Fact>

@@ -12,11 +12,13 @@ Public Class StartTests
     <Fact>
     Public Sub StartAcceptsTheLicenceAndOpensTheCatalogueOfTheSettings()
         MySettings.Default.Reset()
-        Dim form As main = StartMain(NewCatalogue())
+        StartMain(NewCatalogue())
         Assert.True(MySettings.Default.lizenz)
+        Store("0a0b0c0d", "Abba", "Gold", "SOS||3:20")
+        Forms.main = Nothing
+        Dim form As main = StartMain(MySettings.Default.database)
         Assert.True(form.mainstrip.Enabled)
-        Assert.Equal(0, form.db.dt_sql.Rows.Count)
-        Assert.Equal(0, form.db.setdatabase(MySettings.Default.database))
+        Assert.Equal("GoldAbba", form.tv.Nodes(0).Text.Replace(" ", ""))
     End Sub
 End Class
 
