@@ -20,7 +20,7 @@ Public Class CatalogueTests
         Return form.tv.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text.Replace(" ", "")).ToArray()
     End Function
 
-    Private Function Search(ByVal field As Func(Of filtercd, TextBox), ByVal text As String, ByVal exact As Boolean) As String()
+    Private Function Search(ByVal field As Func(Of filtercd, Control), ByVal text As String, ByVal exact As Boolean) As String()
         Answering(Sub() form.ts_filter.PerformClick(),
                   Sub(dialog)
                       Dim filter As filtercd = CType(dialog, filtercd)
@@ -99,13 +99,7 @@ Public Class CatalogueTests
         form.db.cd("id=" & first)
         form.db.dt_cd.Rows(0).Item(12) = "verliehen"
         form.db.cdUpdate()
-        Answering(Sub() form.ts_filter.PerformClick(),
-                  Sub(dialog)
-                      Dim filter As filtercd = CType(dialog, filtercd)
-                      filter.t_status.Text = "verliehen"
-                      filter.b_suche.PerformClick()
-                  End Sub)
-        Assert.Equal({"GoldAbba"}, Nodes())
+        Assert.Equal({"GoldAbba"}, Search(Function(f) f.t_status, "verliehen", False))
     End Sub
 
     <Fact>

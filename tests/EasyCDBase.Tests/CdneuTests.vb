@@ -10,7 +10,7 @@ Public Class CdneuTests
         "#" & vbTab & "30000" & vbLf & "#" & vbLf & "# Disc length: 600 seconds" & vbLf & "#" & vbLf & "DISCID=08025603" & vbLf &
         "DTITLE=Sampler / Hits & more" & vbLf & "DYEAR=1999" & vbLf & "DGENRE=Pop" & vbLf & "TTITLE0=Abba - Waterloo" & vbLf &
         "TTITLE1=Queen - Jazz" & vbLf & "TTITLE2=Plain Title" & vbLf & "EXTD=" & vbLf
-    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "ecdb-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly folder As String = TempPath("")
     Private ReadOnly form As main = StartMain(NewCatalogue())
 
     Public Sub New()
@@ -36,7 +36,7 @@ Public Class CdneuTests
     End Sub
 
     Private Shared Function Page(ByVal name As String, ByVal text As String) As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "ecdb-" & Guid.NewGuid().ToString("N") & name)
+        Dim file As String = TempPath(name)
         IO.File.WriteAllText(file, text)
         Return file
     End Function

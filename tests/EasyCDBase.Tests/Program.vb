@@ -14,9 +14,14 @@ Friend Module Program
         End Get
     End Property
 
+    ''' <summary>A new name in the temporary folder, ending in suffix.</summary>
+    Public Function TempPath(ByVal suffix As String) As String
+        Return Path.Combine(Path.GetTempPath(), "ecdb-" & Guid.NewGuid().ToString("N") & suffix)
+    End Function
+
     ''' <summary>A new catalogue file written from the embedded empty database.</summary>
     Public Function NewCatalogue() As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "ecdb-" & Guid.NewGuid().ToString("N") & ".db")
+        Dim file As String = TempPath(".db")
         IO.File.WriteAllBytes(file, Global.EasyCDBase.My.Resources.cdbase)
         Return file
     End Function

@@ -63,7 +63,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub NewCatalogueWritesTheEmptyDatabaseAndRefusesAnExistingFile()
-        Dim file As String = Path.Combine(Path.GetTempPath(), "ecdb-" & Guid.NewGuid().ToString("N") & ".db")
+        Dim file As String = TempPath(".db")
         Assert.Empty(SaveNewCatalogue(file))
         Assert.Equal(Global.EasyCDBase.My.Resources.cdbase, IO.File.ReadAllBytes(file))
         Dim messages As List(Of String) = SaveNewCatalogue(file, "OK")
