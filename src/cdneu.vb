@@ -355,8 +355,7 @@ L0:
         For a = 0 To 7
             dg1.Rows(a).Cells(0).Value = tabel(a)
         Next
-        ' A manual CD always gets "00000000" as DiskID, and that cell cannot be edited. Row 7
-        ' (Jahr) gets no value.
+        ' A manual CD always gets "00000000" as DiskID, and that cell cannot be edited.
         dg1.Rows(0).Cells(1).Value = "00000000"
         dg1.Rows(0).Cells(1).ReadOnly = True
         dg1.Rows(1).Cells(1).Value = ""	 'Interpret
@@ -365,6 +364,7 @@ L0:
         dg1.Rows(4).Cells(1).Value = "0:00" 'Total Time
         dg1.Rows(5).Cells(1).Value = ""	 'Kategorie
         dg1.Rows(6).Cells(1).Value = ""	 'Genre
+        dg1.Rows(7).Cells(1).Value = ""	 'Jahr
     End Sub
 
     Private Sub b_cdedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_cdedit.Click

@@ -129,8 +129,9 @@ Public Class CdneuTests
     End Sub
 
     <Fact>
-    Public Sub AManualCdIsEnteredWithItsTrackGridResizedAndStored()
+    Public Sub AManualCdWithoutAYearIsEnteredWithItsTrackGridResizedAndStored()
         Dim grid As DataGridView = Nothing
+        Dim year As String = Nothing
         Answering(Sub() form.ts_neu.PerformClick(),
                   Sub(dialog)
                       Dim cd As cdneu = CType(dialog, cdneu)
@@ -138,7 +139,6 @@ Public Class CdneuTests
                       cd.b_cdmneu.PerformClick()
                       cd.dg1.Rows(1).Cells(1).Value = "Abba"
                       cd.dg1.Rows(2).Cells(1).Value = "Gold"
-                      cd.dg1.Rows(7).Cells(1).Value = "1975"
                       For Each tracks As String In {"3", "2"}
                           cd.dg1.Rows(3).Cells(1).Value = tracks
                           Raise(cd.dg1, "OnCellEndEdit", New DataGridViewCellEventArgs(1, 3))
@@ -146,12 +146,15 @@ Public Class CdneuTests
                       cd.dg2.Rows(0).Cells(1).Value = "SOS"
                       cd.dg2.Rows(1).Cells(3).Value = "3:20"
                       cd.b_editerl.PerformClick()
+                      year = Rows(cd.lvcd)(7)
                       cd.b_dbwrite.PerformClick()
                       grid = cd.dg2
                       cd.b_exit.PerformClick()
                   End Sub)
         Assert.Equal({"1", "2"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
         Assert.Equal("GoldAbba", form.tv.Nodes(0).Text.Replace(" ", ""))
+        Assert.Equal("Jahr|", year)
+        Assert.Equal(0, CInt(Query("SELECT jahr FROM cd").Rows(0)(0)))
         Assert.Equal("SOS 0| 200", String.Join("|", Query("SELECT titeltext, titeltime FROM titel ORDER BY nr").Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray))))
     End Sub
 
