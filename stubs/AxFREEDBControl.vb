@@ -37,12 +37,12 @@ Namespace Global.AxFREEDBControl
             Return If(Environment.GetEnvironmentVariable(name), "")
         End Function
 
-        ''' <summary>Each drive as "D:" followed by "|".</summary>
+        ''' <summary>Each drive as its letter followed by "|", in letter order.</summary>
         Public Function GetCdRoms() As String
             Dim drives As String = ""
             If Directory.Exists(Folder("FREEDB_DRIVES")) Then
-                For Each toc As String In Directory.GetFiles(Folder("FREEDB_DRIVES"), "*.toc")
-                    drives &= Path.GetFileNameWithoutExtension(toc).ToUpper() & ":|"
+                For Each toc As String In Directory.GetFiles(Folder("FREEDB_DRIVES"), "*.toc").OrderBy(Function(f) f.ToUpper())
+                    drives &= Path.GetFileNameWithoutExtension(toc).ToUpper() & "|"
                 Next
             End If
             Return drives

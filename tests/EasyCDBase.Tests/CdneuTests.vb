@@ -52,9 +52,10 @@ Public Class CdneuTests
     <Fact>
     Public Sub FreedbLookupOfTheDiscInTheDriveShowsTheEntryAndDatenUebernehmenFillsTheLists()
         File.WriteAllText(Path.Combine(folder, "freedb", "misc", "08025603"), Entry)
+        File.WriteAllText(Path.Combine(folder, "drives", "E.toc"), "")
         Dim cd As cdneu = Forms.cdneu
         cd.Show()
-        Assert.Equal({"D:"}, cd.ts_cdr.Items.Cast(Of String)().ToArray())
+        Assert.Equal({"D", "E"}, cd.ts_cdr.Items.Cast(Of String)().ToArray())
         cd.b_requ.PerformClick()
         Assert.Same(cd.TabPage2, cd.TabControl1.SelectedTab)
         WaitFor(Function() cd.WebBrowser1.DocumentText.Contains("DISCID="))
