@@ -13,7 +13,7 @@ Namespace Global.System.Windows.Forms
         Inherits UserControl
 
         Private ReadOnly view As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill, .BackColor = Color.White}
-        Private ReadOnly history As New List(Of Uri)
+        Private ReadOnly history As New List(Of String)
         Private position As Integer = -1
         Private printed As Integer
 
@@ -26,21 +26,27 @@ Namespace Global.System.Windows.Forms
 
         Public Property Url As Uri
             Get
-                Return If(position < 0, Nothing, history(position))
+                Return If(position < 0, Nothing, UriOf(history(position)))
             End Get
             Set(ByVal value As Uri)
                 Navigate(value.AbsoluteUri)
             End Set
         End Property
 
+        ''' <summary>An empty address shows an empty page.</summary>
         Public Sub Navigate(ByVal urlString As String)
+            history.RemoveRange(position + 1, history.Count - position - 1)
+            history.Add(If(urlString = "", "about:blank", urlString))
+            position += 1
+            LoadPage(history(position))
+        End Sub
+
+        ''' <summary>An address without a scheme is taken as an http: address.</summary>
+        Private Shared Function UriOf(ByVal urlString As String) As Uri
             Dim address As Uri = Nothing
             If Not Uri.TryCreate(urlString, UriKind.Absolute, address) Then address = New Uri("http://" & urlString)
-            history.RemoveRange(position + 1, history.Count - position - 1)
-            history.Add(address)
-            position += 1
-            LoadPage(address)
-        End Sub
+            Return address
+        End Function
 
         Public Function GoBack() As Boolean
             If position < 1 Then Return False
@@ -62,13 +68,16 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         ''' <summary>Reads the page on a worker thread and shows it on the control's thread.</summary>
-        Private Sub LoadPage(ByVal address As Uri)
+        Private Sub LoadPage(ByVal urlString As String)
             Dim context As SynchronizationContext = If(SynchronizationContext.Current, New SynchronizationContext())
             ThreadPool.QueueUserWorkItem(
                 Sub()
                     Dim page As String
                     Try
-                        If address.IsFile Then
+                        Dim address As Uri = UriOf(urlString)
+                        If address.Scheme = "about" Then
+                            page = ""
+                        ElseIf address.IsFile Then
                             page = File.ReadAllText(address.LocalPath)
                         Else
                             Using client As New WebClient()
@@ -76,15 +85,15 @@ Namespace Global.System.Windows.Forms
                             End Using
                         End If
                     Catch ex As Exception
-                        page = "Die Seite " & address.AbsoluteUri & " konnte nicht geladen werden." & vbLf & ex.Message
+                        page = "Die Seite " & urlString & " konnte nicht geladen werden." & vbLf & ex.Message
                     End Try
                     page = Regex.Replace(page, "\r?\n", vbCrLf)
-                    context.Post(Sub() ShowPage(address, page), Nothing)
+                    context.Post(Sub() ShowPage(urlString, page), Nothing)
                 End Sub)
         End Sub
 
-        Private Sub ShowPage(ByVal address As Uri, ByVal page As String)
-            If position < 0 OrElse history(position) IsNot address Then Return
+        Private Sub ShowPage(ByVal urlString As String, ByVal page As String)
+            If position < 0 OrElse history(position) IsNot urlString Then Return
             If page.TrimStart().StartsWith("<") Then
                 DocumentText = page
                 Dim lines As String = Regex.Replace(page, "<(br|/p|/h\d|/div|/li|/tr)\b[^>]*>", vbCrLf, RegexOptions.IgnoreCase)
@@ -98,7 +107,13 @@ Namespace Global.System.Windows.Forms
         Public Sub ShowPrintDialog()
             Using dialog As New PrintDialog()
                 dialog.Document = PageDocument()
-                If dialog.ShowDialog() = DialogResult.OK Then dialog.Document.Print()
+                If dialog.ShowDialog() <> DialogResult.OK Then Return
+                ' Mono's print dialog closes with OK though no printer is installed.
+                If PrinterSettings.InstalledPrinters.Count = 0 Then
+                    MessageBox.Show("Es ist kein Drucker installiert.", "Drucken")
+                Else
+                    dialog.Document.Print()
+                End If
             End Using
         End Sub
 

@@ -181,9 +181,9 @@ Public Class CdneuTests
             printing.AddRange(Answering(Sub() print.PerformClick(),
                                         Sub(dialog)
                                             printing.Add(dialog.GetType().Name)
-                                            dialog.Close()
+                                            dialog.AcceptButton.PerformClick()
                                         End Sub))
         Next
-        Assert.Equal({"DialogForm", "Es ist kein Drucker installiert."}, printing)
+        Assert.Equal({"DialogForm", "Es ist kein Drucker installiert.", "Es ist kein Drucker installiert."}, printing)
     End Sub
 End Class
