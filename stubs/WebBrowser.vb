@@ -107,27 +107,26 @@ Namespace Global.System.Windows.Forms
         Public Sub ShowPrintDialog()
             Using dialog As New PrintDialog()
                 dialog.Document = PageDocument()
-                If dialog.ShowDialog() <> DialogResult.OK Then Return
                 ' Mono's print dialog closes with OK though no printer is installed.
-                If PrinterSettings.InstalledPrinters.Count = 0 Then
-                    MessageBox.Show("Es ist kein Drucker installiert.", "Drucken")
-                Else
-                    dialog.Document.Print()
-                End If
+                If dialog.ShowDialog() = DialogResult.OK AndAlso Not NoPrinter("Drucken") Then dialog.Document.Print()
             End Using
         End Sub
 
         Public Sub ShowPrintPreviewDialog()
             ' Mono's preview needs an installed printer; without one it asks for it at each paint.
-            If PrinterSettings.InstalledPrinters.Count = 0 Then
-                MessageBox.Show("Es ist kein Drucker installiert.", "Druckvorschau")
-                Return
-            End If
+            If NoPrinter("Druckvorschau") Then Return
             Using dialog As New PrintPreviewDialog()
                 dialog.Document = PageDocument()
                 dialog.ShowDialog()
             End Using
         End Sub
+
+        ''' <summary>Says so, under caption, when no printer is installed.</summary>
+        Private Shared Function NoPrinter(ByVal caption As String) As Boolean
+            If PrinterSettings.InstalledPrinters.Count > 0 Then Return False
+            MessageBox.Show("Es ist kein Drucker installiert.", caption)
+            Return True
+        End Function
 
         ''' <summary>Prints the page's text, as many pages as it needs.</summary>
         Private Function PageDocument() As PrintDocument
