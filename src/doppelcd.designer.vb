@@ -58,7 +58,7 @@ Partial Class doppelcd
         Me.lb.Margin = New System.Windows.Forms.Padding(5)
         Me.lb.Name = "lb"
         Me.lb.Size = New System.Drawing.Size(525, 436)
-        Me.lb.Sorted = True
+        Me.lb.Sorted = False
         Me.lb.TabIndex = 0
         '
         'b

@@ -9,7 +9,7 @@ Public Class doppelcd
         ' Quotes were doubled above so the search text stays inside the LIKE literals.
         main.db.sql("SELECT cd.id, cd.album, interpret.interpret FROM (cd " & _
                     "INNER JOIN interpret ON cd.interpret = interpret.id) WHERE " & _
-                    "(cd.id > 0) AND (cd.album LIKE '%" & suche & "%') OR (interpret.interpret LIKE '%" & suche & "%') ORDER BY cd.album")
+                    "(cd.id > 0) AND ((cd.album LIKE '%" & suche & "%') OR (interpret.interpret LIKE '%" & suche & "%')) ORDER BY cd.album")
         For i = 0 To main.db.dt_sql.Rows.Count - 1
             s = main.db.dt_sql.Rows(i).Item("album")
             ' The list uses the fixed-width Courier New font, so padding to 45 characters lines

@@ -10,10 +10,9 @@ Imports AxFREEDBControl
 Public Class main
     Public WithEvents db As New DataBase
     ''' <summary>
-    ''' Index of the top-level node that was painted red when the tree lost focus. It is reset to 0
-    ''' on every rebuild.
+    ''' The node that was painted red when the tree lost focus. It is cleared on every rebuild.
     ''' </summary>
-    Dim marker As Integer = 0
+    Dim marker As TreeNode = Nothing
     ''' <summary>
     ''' True only after a title or artist search, so that tv_AfterSelect highlights the matching
     ''' tracks.
@@ -88,6 +87,7 @@ Public Class main
                         ' m_option turns them back on once setdatabase returns 0.
                         mainstrip.Enabled = False
                         secstrip.Enabled = False
+                        Exit Sub
                     End If
                 Case DialogResult.No
                     mainstrip.Enabled = False
@@ -219,7 +219,8 @@ ex:
     End Sub
 
     ''' <summary>
-    ''' Saves the four note fields of the one CD loaded in dt_cd. Any other row count is refused.
+    ''' Saves the four note fields of the one CD loaded in dt_cd. Any other row count is refused,
+    ''' and a failed update says so too.
     ''' </summary>
     Private Sub ts_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_save.Click
         On Error Resume Next
@@ -246,6 +247,7 @@ ex:
         db.dt_cd.Rows(0).Item(13) = t_hin.Text
 
         db.cdUpdate()
+        If Err.Number <> 0 Then MsgBox("Eingaben konnten nicht gespeichert werden.", MsgBoxStyle.Critical, "Fehler")
 
         ts_save.Enabled = True
 
@@ -277,7 +279,7 @@ ex:
         cdident.Text = ""
         lv_cd.Items.Clear()
         lv_titel.Items.Clear()
-        marker = 0
+        marker = Nothing
 
         Dim tNd, e As TreeNode
         Dim str As String
@@ -341,10 +343,11 @@ ex:
                 ' The artist view puts the artist first, padded to 35 characters.
                 db.sql("SELECT cd.id, interpret.interpret, cd.album FROM (cd RIGHT OUTER JOIN interpret ON cd.interpret = interpret.id) WHERE (cd.album <> '')")
                 Dim i2 As Data.DataTable = db.dt_sql.Copy()
-                ' With showsampler, CDs are also listed under each track artist. Merge appends
-                ' those rows, and the sorted view then interleaves them by artist and album.
+                ' With showsampler, CDs are also listed under each track artist, once per CD and
+                ' artist. Merge appends those rows, and the sorted view then interleaves them by
+                ' artist and album.
                 If My.Settings.showsampler Then
-                    db.sql("SELECT cd.id, interpret.interpret, cd.album FROM ((titel INNER JOIN cd ON titel.cdid = cd.id) LEFT OUTER JOIN interpret ON titel.interpret = interpret.id) WHERE (interpret.interpret <> '')")
+                    db.sql("SELECT DISTINCT cd.id, interpret.interpret, cd.album FROM ((titel INNER JOIN cd ON titel.cdid = cd.id) LEFT OUTER JOIN interpret ON titel.interpret = interpret.id) WHERE (interpret.interpret <> '')")
                     i2.Merge(db.dt_sql, True)
                 End If
 
@@ -393,11 +396,12 @@ ex:
                         If filtercd.match = True Then
                             strsql = "interpret.interpret ='" & sval & "'"
                         End If
-                        ' The artist search combines CDs by album artist and CDs by track artist.
+                        ' The artist search combines CDs by album artist and CDs by track artist,
+                        ' the latter once per CD and artist.
                         ' The merged table replaces dt_sql so the loop below reads both.
                         db.sql("SELECT cd.id, interpret.interpret, cd.album FROM (cd RIGHT OUTER JOIN interpret ON cd.interpret = interpret.id) WHERE (cd.album <> '') AND (" & strsql & ")")
                         Dim i2 As Data.DataTable = db.dt_sql.Copy()
-                        db.sql("SELECT cd.id, interpret.interpret, cd.album FROM ((titel RIGHT OUTER JOIN interpret ON titel.interpret = interpret.id) LEFT OUTER JOIN cd ON titel.cdid = cd.id) WHERE (cd.album <> '') AND (" & strsql & ")")
+                        db.sql("SELECT DISTINCT cd.id, interpret.interpret, cd.album FROM ((titel RIGHT OUTER JOIN interpret ON titel.interpret = interpret.id) LEFT OUTER JOIN cd ON titel.cdid = cd.id) WHERE (cd.album <> '') AND (" & strsql & ")")
                         i2.Merge(db.dt_sql, True)
                         db.dt_sql.Clear()
                         db.dt_sql = i2.Copy
@@ -437,8 +441,8 @@ ex:
 
     Private Sub tv_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tv.AfterSelect
         ' Restores black on the node marked red when focus was last lost.
-        If tv.Nodes.Count <> marker Then
-            tv.Nodes.Item(marker).ForeColor = Color.Black
+        If marker IsNot Nothing Then
+            marker.ForeColor = Color.Black
         End If
 
         Dim found As Boolean
@@ -538,7 +542,7 @@ ex:
     Private Sub tv_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tv.LostFocus
         On Error Resume Next
         tv.SelectedNode.ForeColor = Color.Red
-        marker = tv.SelectedNode.Index
+        marker = tv.SelectedNode
     End Sub
 
     Private Sub t_bem_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t_bem.TextChanged

@@ -42,7 +42,7 @@ Public Class CatalogueTests
 
     <Fact>
     Public Sub ArtistViewAddsTheTrackArtistsOfSamplersWhenTheOptionIsOn()
-        Store("0a0b0c0d", "Sampler", "Hits", "One|Abba|3:00", "Two|Queen|3:00")
+        Store("0a0b0c0d", "Sampler", "Hits", "One|Abba|3:00", "Two|Queen|3:00", "Three|Abba|3:00")
         Store("0a0b0c0e", "Queen", "Jazz", "Mustapha||3:00")
         form.ts_interpret.PerformClick()
         Assert.Equal({"AbbaHits", "QueenHits", "QueenJazz", "SamplerHits"}, Nodes())
@@ -54,14 +54,14 @@ Public Class CatalogueTests
     <Fact>
     Public Sub SecondCdOfADoubleCdIsLinkedThroughDoppelcdAndShownAsChild()
         Store("0a0b0c0d", "Pink Floyd", "The Wall 1", "In the Flesh?||3:16")
-        Store("0a0b0c0f", "Abba", "Arrival", "Dancing Queen||3:50")
+        Store("0a0b0c0f", "Abba", "The Wall 1", "Dancing Queen||3:50")
         Forms.cdneu.Show()
         Answering(Sub() Forms.cdneu.b_dcd.PerformClick(),
                   Sub(dialog)
                       Dim choose As doppelcd = CType(dialog, doppelcd)
                       choose.tb.Text = "wall"
                       choose.b.PerformClick()
-                      choose.lb.SelectedIndex = 0
+                      choose.lb.SelectedIndex = choose.lb.FindString("The Wall 1".PadRight(45) & "Pink Floyd")
                       GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(choose.lb, {EventArgs.Empty})
                   End Sub)
         Assert.Equal("1. CD-ID: 1", Forms.cdneu.l_cdid.Text)
@@ -77,7 +77,7 @@ Public Class CatalogueTests
     <Fact>
     Public Sub SearchFindsEachFieldLooselyOrExactly()
         Dim first As Integer = Store("0a0b0c0d", "O'Brien", "Irish Songs", "Lovesong||3:00")
-        Store("0a0b0c0e", "Sampler", "Love", "Waterloo|Dubliners|2:45")
+        Store("0a0b0c0e", "Sampler", "Love", "Waterloo|Dubliners|2:45", "Molly|Dubliners|3:00")
         form.db.cd("id=" & first)
         form.db.dt_cd.Rows(0).Item(11) = "Regal 3"
         form.db.dt_cd.Rows(0).Item(12) = "verliehen"
@@ -133,10 +133,15 @@ Public Class CatalogueTests
     End Sub
 
     <Fact>
-    Public Sub SavingWithoutASelectedCdIsRefused()
+    Public Sub SavingWithoutASelectedCdOrWhenTheUpdateFailsIsRefused()
         Store("0a0b0c0d", "Abba", "Gold", "SOS||3:20")
         form.ts_album.PerformClick()
         Assert.Equal({"Eingaben konnten nicht gespeichert werden."}, Answering(Sub() form.ts_save.PerformClick(), Nothing))
+        form.tv.SelectedNode = form.tv.Nodes(0)
+        Query("DELETE FROM cd")
+        form.t_bem.Text = "neu"
+        Assert.Equal({"Eingaben konnten nicht gespeichert werden."}, Answering(Sub() form.ts_save.PerformClick(), Nothing))
+        Assert.True(form.ts_save.Enabled)
     End Sub
 
     <Fact>

@@ -72,11 +72,12 @@ Public Class MenuTests
 
     <Fact>
     Public Sub StartWithoutACatalogueAsksAndLocksTheStripsWhenNoneIsChosen()
-        Forms.main = Nothing
-        Dim messages As List(Of String) = Nothing
         MySettings.Default.database = ""
-        messages = Answering(Sub() Forms.main.Show(), Nothing, "No")
-        Assert.Equal({"Es wurde keine Datenbank ausgewählt. Wollen Sie eine Datenbank auswählen?"}, messages)
-        Assert.False(Forms.main.mainstrip.Enabled Or Forms.main.secstrip.Enabled)
+        For Each answer As String In {"No", "Yes"}
+            Forms.main = Nothing
+            Dim messages As List(Of String) = Answering(Sub() Forms.main.Show(), Sub(dialog) CType(dialog, setting).b_abbr.PerformClick(), answer)
+            Assert.Equal({"Es wurde keine Datenbank ausgewählt. Wollen Sie eine Datenbank auswählen?"}, messages)
+            Assert.False(Forms.main.mainstrip.Enabled Or Forms.main.secstrip.Enabled)
+        Next
     End Sub
 End Class
