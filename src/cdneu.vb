@@ -7,7 +7,7 @@ Partial Public Class cdneu
 
     Private work As Boolean = False
 
-    Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Long, ByVal hwndCallback As Long) As Long
+    Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hwndCallback As IntPtr) As Integer
 
     Public Sub New()
         InitializeComponent()
@@ -15,7 +15,7 @@ Partial Public Class cdneu
     End Sub
 
     Private Sub cdneu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim cda As Byte
+        Dim cda As Integer
         pb.Style = ProgressBarStyle.Continuous
         Dim lf() As String = Split(Me.freedb.GetCdRoms, "|")
         ts_cdr.Items.Clear()
@@ -23,7 +23,7 @@ Partial Public Class cdneu
         For cda = 0 To lf.Length - 2
             ts_cdr.Items.Add(lf(cda))
         Next
-        ts_cdr.SelectedIndex = 0
+        If ts_cdr.Items.Count > 0 Then ts_cdr.SelectedIndex = 0
         b_cd.SelectedIndex = 0
         lvcd.Items.Clear()
         lvtitel.Items.Clear()
@@ -197,9 +197,8 @@ Partial Public Class cdneu
         Dim a1 As Short, i As Short
         Dim lvitem As ListViewItem
         Dim da3() As String
-        ' CShort overflows if "<PRE>" starts past position 32767, which also lands in L0. IndexOf
-        ' here is case-sensitive, so "<pre>" is not found.
-        Dim pos As Short = CShort(seite.IndexOf("<PRE>"))
+        ' IndexOf here is case-sensitive, so "<pre>" is not found.
+        Dim pos As Integer = seite.IndexOf("<PRE>")
         If pos = -1 Then
             MsgBox("Die Webseite ist kein Datenbankauszug.", MsgBoxStyle.Critical)
             Exit Sub
@@ -381,7 +380,7 @@ L0:
             dg1.Rows(a).Cells(1).Value = lvcd.Items(a).SubItems(1).Text
         Next
 
-        dg2.Rows.Add(lvtitel.Items.Count)
+        If lvtitel.Items.Count > 0 Then dg2.Rows.Add(lvtitel.Items.Count)
         For a = 0 To lvtitel.Items.Count - 1
             dg2.Rows(a).Cells(0).Value = lvtitel.Items(a).SubItems(0).Text
             dg2.Rows(a).Cells(1).Value = lvtitel.Items(a).SubItems(1).Text
@@ -480,15 +479,17 @@ L0:
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim cdr As String = ts_cdr.Text.ToUpper()
         ' The drive text becomes the letter before ":". With "D" the commands are "Open D: Alias
-        ' LaufwerkD Type CDAudio" and "Set LaufwerkD Door Closed". The MCI return values are not
-        ' checked.
+        ' LaufwerkD Type CDAudio", "Set LaufwerkD Door Closed" and "Close LaufwerkD", which frees
+        ' the drive again. The MCI return values are not checked.
         mciSendString("Open " & cdr & ": Alias Laufwerk" & cdr & " Type CDAudio", 0, 0, 0)
         mciSendString("Set Laufwerk" & cdr & " Door Closed", 0, 0, 0)
+        mciSendString("Close Laufwerk" & cdr, 0, 0, 0)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim cdr As String = ts_cdr.Text.ToUpper()
         mciSendString("Open " + cdr + ": Alias Laufwerk" + cdr + " Type CDAudio", 0, 0, 0)
         mciSendString("Set Laufwerk" + cdr + " Door Open", 0, 0, 0)
+        mciSendString("Close Laufwerk" + cdr, 0, 0, 0)
     End Sub
 End Class

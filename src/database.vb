@@ -180,10 +180,10 @@ Public Class DataBase
         dt_cd.Clear()
 
         ' The database assigns the new row's id, so it is read back by disk ID, artist and album.
-        ' When such a CD already exists, the id of the last returned row is used.
+        ' When such a CD already exists, the rows come ordered by id, so the last one is the new CD.
         vg = cdi.info(2)
         vg = vg.Replace("'", "''")
-        cd("diskid=" & Str(Val("&H" & cdi.info(0))) & " AND interpret=" & intid & " AND album='" & vg & "'")
+        cd("diskid=" & Str(Val("&H" & cdi.info(0))) & " AND interpret=" & intid & " AND album='" & vg & "' ORDER BY id")
         trackid = dt_cd.Rows(dt_cd.Rows.Count - 1).Item("id")
 
         'titel erstellen

@@ -2,7 +2,7 @@
    each command on stderr and succeeds. Built as libwinmm.so, found through LD_LIBRARY_PATH. */
 #include <stdio.h>
 
-long long mciSendStringA(const char *command, const char *returnString, long long returnLength, long long callback)
+int mciSendStringA(const char *command, const char *returnString, unsigned int returnLength, void *callback)
 {
     fprintf(stderr, "winmm: %s\n", command);
     return 0;

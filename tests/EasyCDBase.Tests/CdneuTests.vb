@@ -133,6 +133,7 @@ Public Class CdneuTests
     Public Sub AManualCdWithoutAYearIsEnteredWithItsTrackGridResizedAndStored()
         Dim grid As DataGridView = Nothing
         Dim year As String = Nothing
+        File.Delete(Path.Combine(folder, "drives", "D.toc"))
         Answering(Sub() form.ts_neu.PerformClick(),
                   Sub(dialog)
                       Dim cd As cdneu = CType(dialog, cdneu)
@@ -157,6 +158,18 @@ Public Class CdneuTests
         Assert.Equal("Jahr|", year)
         Assert.Equal(0, CInt(Query("SELECT jahr FROM cd").Rows(0)(0)))
         Assert.Equal("SOS 0| 200", String.Join("|", Query("SELECT titeltext, titeltime FROM titel ORDER BY nr").Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray))))
+    End Sub
+
+    <Fact>
+    Public Sub EditingACdWithoutTracksFillsTheGridsAgain()
+        Dim cd As cdneu = Forms.cdneu
+        cd.Show()
+        cd.b_cdmneu.PerformClick()
+        cd.dg1.Rows(1).Cells(1).Value = "Abba"
+        cd.b_editerl.PerformClick()
+        cd.b_cdedit.PerformClick()
+        Assert.Equal("Abba", cd.dg1.Rows(1).Cells(1).Value)
+        Assert.Equal(0, cd.dg2.Rows.Count)
     End Sub
 
     <Fact>
