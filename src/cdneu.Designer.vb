@@ -42,8 +42,8 @@ Partial Class cdneu
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.pb = New System.Windows.Forms.ProgressBar()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.b_cdclose = New System.Windows.Forms.Button()
+        Me.b_cdeject = New System.Windows.Forms.Button()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
@@ -263,8 +263,8 @@ Partial Class cdneu
         Me.TableLayoutPanel3.Controls.Add(Me.freedb, 1, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.b_requ, 1, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.pb, 1, 2)
-        Me.TableLayoutPanel3.Controls.Add(Me.Button1, 0, 1)
-        Me.TableLayoutPanel3.Controls.Add(Me.Button2, 2, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.b_cdclose, 0, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.b_cdeject, 2, 1)
         Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel3.Location = New System.Drawing.Point(3, 3)
         Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
@@ -298,27 +298,27 @@ Partial Class cdneu
         Me.pb.Style = System.Windows.Forms.ProgressBarStyle.Continuous
         Me.pb.TabIndex = 8
         '
-        'Button1
+        'b_cdclose
         '
-        Me.Button1.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.Button1.BackColor = System.Drawing.Color.LightGray
-        Me.Button1.Location = New System.Drawing.Point(79, 79)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(121, 38)
-        Me.Button1.TabIndex = 9
-        Me.Button1.Text = "CD schließen"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.b_cdclose.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.b_cdclose.BackColor = System.Drawing.Color.LightGray
+        Me.b_cdclose.Location = New System.Drawing.Point(79, 79)
+        Me.b_cdclose.Name = "b_cdclose"
+        Me.b_cdclose.Size = New System.Drawing.Size(121, 38)
+        Me.b_cdclose.TabIndex = 9
+        Me.b_cdclose.Text = "CD schließen"
+        Me.b_cdclose.UseVisualStyleBackColor = False
         '
-        'Button2
+        'b_cdeject
         '
-        Me.Button2.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.Button2.BackColor = System.Drawing.Color.LightGray
-        Me.Button2.Location = New System.Drawing.Point(646, 79)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(121, 38)
-        Me.Button2.TabIndex = 10
-        Me.Button2.Text = "CD auswerfen"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.b_cdeject.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.b_cdeject.BackColor = System.Drawing.Color.LightGray
+        Me.b_cdeject.Location = New System.Drawing.Point(646, 79)
+        Me.b_cdeject.Name = "b_cdeject"
+        Me.b_cdeject.Size = New System.Drawing.Size(121, 38)
+        Me.b_cdeject.TabIndex = 10
+        Me.b_cdeject.Text = "CD auswerfen"
+        Me.b_cdeject.UseVisualStyleBackColor = False
         '
         'TabPage2
         '
@@ -924,7 +924,7 @@ Partial Class cdneu
     Friend WithEvents bgw1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents pb As System.Windows.Forms.ProgressBar
     Friend WithEvents l_cdid As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents b_cdclose As System.Windows.Forms.Button
+    Friend WithEvents b_cdeject As System.Windows.Forms.Button
 
 End Class

@@ -117,7 +117,7 @@ Partial Public Class cdneu
         ' Lets the new label texts paint before the eject call runs.
         Application.DoEvents()
         If ertrag = 0 Then
-            Button2_Click(Nothing, Nothing)
+            b_cdeject_Click(Nothing, Nothing)
         End If
     End Sub
 
@@ -476,7 +476,7 @@ L0:
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub b_cdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_cdclose.Click
         Dim cdr As String = ts_cdr.Text.ToUpper()
         ' The drive text becomes the letter before ":". With "D" the commands are "Open D: Alias
         ' LaufwerkD Type CDAudio", "Set LaufwerkD Door Closed" and "Close LaufwerkD", which frees
@@ -486,7 +486,7 @@ L0:
         mciSendString("Close Laufwerk" & cdr, 0, 0, 0)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub b_cdeject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_cdeject.Click
         Dim cdr As String = ts_cdr.Text.ToUpper()
         mciSendString("Open " + cdr + ": Alias Laufwerk" + cdr + " Type CDAudio", 0, 0, 0)
         mciSendString("Set Laufwerk" + cdr + " Door Open", 0, 0, 0)

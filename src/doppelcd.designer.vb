@@ -25,7 +25,7 @@ Partial Class doppelcd
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(doppelcd))
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
         Me.lb = New System.Windows.Forms.ListBox
-        Me.b = New System.Windows.Forms.Button
+        Me.b_suche = New System.Windows.Forms.Button
         Me.tb = New System.Windows.Forms.TextBox
         Me.TableLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
@@ -35,7 +35,7 @@ Partial Class doppelcd
         Me.TableLayoutPanel1.ColumnCount = 1
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.lb, 0, 2)
-        Me.TableLayoutPanel1.Controls.Add(Me.b, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.b_suche, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.tb, 0, 0)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
@@ -61,16 +61,16 @@ Partial Class doppelcd
         Me.lb.Sorted = False
         Me.lb.TabIndex = 0
         '
-        'b
+        'b_suche
         '
-        Me.b.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.b.Location = New System.Drawing.Point(5, 35)
-        Me.b.Margin = New System.Windows.Forms.Padding(5)
-        Me.b.Name = "b"
-        Me.b.Size = New System.Drawing.Size(525, 30)
-        Me.b.TabIndex = 1
-        Me.b.Text = "Suchen"
-        Me.b.UseVisualStyleBackColor = True
+        Me.b_suche.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.b_suche.Location = New System.Drawing.Point(5, 35)
+        Me.b_suche.Margin = New System.Windows.Forms.Padding(5)
+        Me.b_suche.Name = "b_suche"
+        Me.b_suche.Size = New System.Drawing.Size(525, 30)
+        Me.b_suche.TabIndex = 1
+        Me.b_suche.Text = "Suchen"
+        Me.b_suche.UseVisualStyleBackColor = True
         '
         'tb
         '
@@ -102,6 +102,6 @@ Partial Class doppelcd
     End Sub
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents lb As System.Windows.Forms.ListBox
-    Friend WithEvents b As System.Windows.Forms.Button
+    Friend WithEvents b_suche As System.Windows.Forms.Button
     Friend WithEvents tb As System.Windows.Forms.TextBox
 End Class

@@ -1,6 +1,6 @@
 Public Class doppelcd
 
-    Private Sub b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b.Click
+    Private Sub b_suche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_suche.Click
         Dim s As String
         Dim i As Integer
         Dim suche As String = tb.Text.Replace("'", "''")

@@ -6,7 +6,7 @@ Public Class help
         wb.Navigate(My.Settings.helpurl)
     End Sub
 
-    Private Sub b_freedbhome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_helpstart.Click
+    Private Sub b_helpstart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_helpstart.Click
         wb.Navigate(My.Settings.helpurl)
     End Sub
 

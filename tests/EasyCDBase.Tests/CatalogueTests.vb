@@ -60,7 +60,7 @@ Public Class CatalogueTests
                   Sub(dialog)
                       Dim choose As doppelcd = CType(dialog, doppelcd)
                       choose.tb.Text = "wall"
-                      choose.b.PerformClick()
+                      choose.b_suche.PerformClick()
                       choose.lb.SelectedIndex = choose.lb.FindString("The Wall 1".PadRight(45) & "Pink Floyd")
                       GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(choose.lb, {EventArgs.Empty})
                   End Sub)

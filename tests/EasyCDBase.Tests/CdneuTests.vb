@@ -94,7 +94,7 @@ Public Class CdneuTests
         Assert.Equal("08025603 wurde gespeichert", cd.b_l1.Text)
         Assert.Equal("Sampler|Hits & more|LP|geliehen", String.Join("|", Query("SELECT interpret.interpret, album, art, bemerkung FROM cd INNER JOIN interpret ON cd.interpret = interpret.id").Rows(0).ItemArray))
         Assert.Equal("Abba - Waterloo", Query("SELECT interpret.interpret FROM titel INNER JOIN interpret ON titel.interpret = interpret.id WHERE nr = 1").Rows(0)(0))
-        cd.Button1.PerformClick()
+        cd.b_cdclose.PerformClick()
     End Sub
 
     <Fact>
