@@ -154,9 +154,8 @@ Partial Public Class cdneu
     End Sub
 
     Private Sub bgw1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgw1.DoWork
-        Dim vtmp As Integer
         My.Application.DoEvents()
-        vtmp = CInt(freedb.LookupMediaByToc(e.Argument))
+        freedb.LookupMediaByToc(e.Argument)
         work = False
     End Sub
 
@@ -192,11 +191,11 @@ Partial Public Class cdneu
         Dim artist() As String, discid() As String, laenge() As String
         Dim one As String
         Dim ex As Boolean
-        Dim zeile() As String, genre() As String, L1() As String
+        Dim tracklaenge() As String, genre() As String, zeilen() As String
         Dim seite As String = WebBrowser1.DocumentText
         Dim a1 As Short, i As Short
         Dim lvitem As ListViewItem
-        Dim da3() As String
+        Dim teile() As String
         ' IndexOf here is case-sensitive, so "<pre>" is not found.
         Dim pos As Integer = seite.IndexOf("<PRE>")
         If pos = -1 Then
@@ -204,9 +203,9 @@ Partial Public Class cdneu
             Exit Sub
         End If
         Dim dinfo As String
-        Dim da5() As String
+        Dim feld() As String
         Dim titel() As String
-        Dim exdata As Short
+        Dim tracks As Short
         Dim jahr() As String
 
         'Nur der Text nach <PRE> wird ausgewertet.
@@ -216,24 +215,24 @@ Partial Public Class cdneu
         dtitel = dtitel.Replace(vbTab, "")
         dtitel = dtitel.Replace(vbLf, "")
         dtitel = dtitel.Replace("&amp;", "&")
-        L1 = dtitel.Split(ControlChars.Cr)
+        zeilen = dtitel.Split(ControlChars.Cr)
         ' Only the first matching line is used. No match leaves an empty array, and the index
         ' raises an error handled at L0.
-        discid = Filter(L1, "DISCID=")
+        discid = Filter(zeilen, "DISCID=")
         discid = discid(0).Split(CChar("="))
-        artist = Filter(L1, "DTITLE=")
+        artist = Filter(zeilen, "DTITLE=")
         artist = artist(0).Split(CChar("="))
         ' "Interpret / Album" gives artist(0) as the interpreter and artist(1) as the album.
         ' Without a "/" artist(1) is missing and the error jumps to L0. Text after a second "/" is
         ' dropped.
         artist = artist(1).Split(CChar("/"))		'Zeichen "/" löst nach Interpret und Titel auf.
-        jahr = Filter(L1, "DYEAR=")
+        jahr = Filter(zeilen, "DYEAR=")
         jahr = jahr(0).Split(CChar("="))
-        genre = Filter(L1, "DGENRE=")
+        genre = Filter(zeilen, "DGENRE=")
         genre = genre(0).Split(CChar("="))
         ' "# Disc length: 1833 seconds" split on spaces gives "#", "Disc", "length:", "1833",
         ' "seconds", so laenge(3) is the second count.
-        laenge = Filter(L1, "# Disc length:")   '# Disc length: 1833 seconds
+        laenge = Filter(zeilen, "# Disc length:")   '# Disc length: 1833 seconds
         laenge = laenge(0).Split(CChar(" "))
 
         'frame offset besorgen
@@ -242,13 +241,13 @@ Partial Public Class cdneu
         ' Collects the lines after the "Track frame offsets" header up to the first line that is
         ' exactly "#". The header is skipped because ex is set only after the check. Each
         ' collected line has "#" removed and is joined with single spaces.
-        For a1 = 0 To L1.Length - 1
-            If L1(a1) = "#" Then ex = False
+        For a1 = 0 To zeilen.Length - 1
+            If zeilen(a1) = "#" Then ex = False
             If ex = True Then
-                one = Trim(L1(a1).Replace("#", ""))
+                one = Trim(zeilen(a1).Replace("#", ""))
                 dinfo = dinfo & one & " "
             End If
-            If L1(a1).IndexOf("Track frame offsets") > 0 Then
+            If zeilen(a1).IndexOf("Track frame offsets") > 0 Then
                 ex = True
             End If
         Next
@@ -256,53 +255,53 @@ Partial Public Class cdneu
         'offset schon in länge umrechnen
         dinfo = freedb.get_CalTracklength(dinfo)
 
-        zeile = dinfo.Split(CChar(" "))
+        tracklaenge = dinfo.Split(CChar(" "))
         i = 0
-        ' exdata is the track count: one more than the lengths from the offsets, because the last
-        ' track has no following offset. Example: zeile = {"200","180"} and laenge(3) = "600" give
-        ' exdata = 3, i = 380, and zeile(2) = Str(600 - 380 - 7) = " 213".
-        exdata = CShort(zeile.Length + 1)
+        ' tracks is the track count: one more than the lengths from the offsets, because the last
+        ' track has no following offset. Example: tracklaenge = {"200","180"} and laenge(3) = "600"
+        ' give tracks = 3, i = 380, and tracklaenge(2) = Str(600 - 380 - 7) = " 213".
+        tracks = CShort(tracklaenge.Length + 1)
 
         'länge = länge der trackoffsets
-        For a1 = 0 To exdata - 2
+        For a1 = 0 To tracks - 2
             ' i is a Short, so a sum above 32767 overflows and jumps to L0.
-            i = CShort(Val(zeile(a1)) + i)
+            i = CShort(Val(tracklaenge(a1)) + i)
         Next
-        'letzten wert von zeile(max+1) auf die resttitellänge
-        ReDim Preserve zeile(exdata - 1)
-        zeile(exdata - 1) = Str(Val(laenge(3)) - i - 7)
+        'letzten wert von tracklaenge(max+1) auf die resttitellänge
+        ReDim Preserve tracklaenge(tracks - 1)
+        tracklaenge(tracks - 1) = Str(Val(laenge(3)) - i - 7)
 
         'array titel()
-        ReDim titel(exdata - 1)
-        For a1 = 0 To exdata - 1
+        ReDim titel(tracks - 1)
+        For a1 = 0 To tracks - 1
             ' For a1 = 1 the filter also matches TTITLE10 to TTITLE19. Only the first hit is used,
             ' which is TTITLE1 when it comes first in the page.
-            da5 = Filter(L1, "TITLE" & CStr(a1))    'TITLE0=Tortuga
-            da5 = da5(0).Split(CChar("="))
-            titel(a1) = da5(1)
+            feld = Filter(zeilen, "TITLE" & CStr(a1))    'TITLE0=Tortuga
+            feld = feld(0).Split(CChar("="))
+            titel(a1) = feld(1)
         Next
 
         'Array in tabelle übertragen
         With lvtitel
             .Items.Clear()
-            For a1 = 0 To exdata - 1
+            For a1 = 0 To tracks - 1
                 'Nr.
                 lvitem = .Items.Add(CStr(a1 + 1))
                 one = titel(a1)
                 ' Only a separator after position 0 splits the title, and an empty b_trenn never
                 ' splits. The text before the separator goes to the Interpret column and the text
                 ' after it to Titel.
-                If one.IndexOf(CStr(b_trenn.Text)) > 0 Then
+                If one.IndexOf(b_trenn.Text) > 0 Then
                     'Trennzeichen vorhanden.
-                    da3 = Split(one, b_trenn.Text)
-                    lvitem.SubItems.Add(Trim(da3(1)))
-                    lvitem.SubItems.Add(Trim(da3(0)))
+                    teile = Split(one, b_trenn.Text)
+                    lvitem.SubItems.Add(Trim(teile(1)))
+                    lvitem.SubItems.Add(Trim(teile(0)))
                 Else
                     lvitem.SubItems.Add(Trim(one))
                     lvitem.SubItems.Add("")
                 End If
                 'Länge
-                lvitem.SubItems.Add(freedb.SecondsToTimeString(zeile(a1)))
+                lvitem.SubItems.Add(freedb.SecondsToTimeString(tracklaenge(a1)))
             Next
         End With
 
@@ -320,7 +319,7 @@ Partial Public Class cdneu
             lvitem.BackColor = Color.LightGray
             lvitem.SubItems.Add(Trim(artist(1)))
             lvitem = .Items.Add("Tracks")
-            lvitem.SubItems.Add(CStr(exdata))
+            lvitem.SubItems.Add(CStr(tracks))
             lvitem = .Items.Add("Total Time")
             lvitem.BackColor = Color.LightGray
             lvitem.SubItems.Add(freedb.SecondsToTimeString(Int(laenge(3))))

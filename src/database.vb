@@ -104,7 +104,7 @@ Public Class DataBase
     Function cdnew(ByVal cdi As cdinfo) As SByte
         'returnt 0 bei erfolg, -1 bei Fehler oder Abbruch
         Dim vg As String = ""
-        Dim trackid As Integer
+        Dim newcdid As Integer
 
         If cdi.info(0).Length < 5 Then
             MsgBox("Ohne DiskID geht nix.", MsgBoxStyle.Information, "Fehler")
@@ -162,18 +162,18 @@ Public Class DataBase
         End If
 
         'cd erstellen
-        Dim src_CD As DataRow = dt_cd.NewRow
-        src_CD("diskid") = Val("&H" & cdi.info(0))
-        src_CD("interpret") = intid
-        src_CD("album") = cdi.info(2)
-        src_CD("tracks") = cdi.info(3)
-        src_CD("totaltime") = timestringToSec(cdi.info(4))
-        src_CD("jahr") = Val(cdi.info(7))
-        src_CD("kategory") = cdi.info(5)
-        src_CD("genre") = cdi.info(6)
-        src_CD("art") = cdi.info(8)
-        src_CD("bemerkung") = cdi.info(9)
-        dt_cd.Rows.Add(src_CD)
+        Dim rowCd As DataRow = dt_cd.NewRow
+        rowCd("diskid") = Val("&H" & cdi.info(0))
+        rowCd("interpret") = intid
+        rowCd("album") = cdi.info(2)
+        rowCd("tracks") = cdi.info(3)
+        rowCd("totaltime") = timestringToSec(cdi.info(4))
+        rowCd("jahr") = Val(cdi.info(7))
+        rowCd("kategory") = cdi.info(5)
+        rowCd("genre") = cdi.info(6)
+        rowCd("art") = cdi.info(8)
+        rowCd("bemerkung") = cdi.info(9)
+        dt_cd.Rows.Add(rowCd)
         cdUpdate()
 
 
@@ -184,21 +184,21 @@ Public Class DataBase
         vg = cdi.info(2)
         vg = vg.Replace("'", "''")
         cd("diskid=" & Str(Val("&H" & cdi.info(0))) & " AND interpret=" & intid & " AND album='" & vg & "' ORDER BY id")
-        trackid = dt_cd.Rows(dt_cd.Rows.Count - 1).Item("id")
+        newcdid = dt_cd.Rows(dt_cd.Rows.Count - 1).Item("id")
 
         'titel erstellen
         titelschema()
         For i = 0 To (cdi.titel.GetLength(0) - 1)
-            Dim srctl As DataRow = dt_titel.NewRow
-            srctl("cdid") = trackid
-            srctl("nr") = Val(cdi.titel(i, 0))
-            srctl("titeltext") = cdi.titel(i, 1)
-            srctl("titeltime") = timestringToSec(cdi.titel(i, 3))
+            Dim rowTitel As DataRow = dt_titel.NewRow
+            rowTitel("cdid") = newcdid
+            rowTitel("nr") = Val(cdi.titel(i, 0))
+            rowTitel("titeltext") = cdi.titel(i, 1)
+            rowTitel("titeltime") = timestringToSec(cdi.titel(i, 3))
             ' Tracks without an artist keep a null interpret column.
             If cdi.titel(i, 2) <> "" Then
-                srctl("interpret") = interpretid(cdi.titel(i, 2))
+                rowTitel("interpret") = interpretid(cdi.titel(i, 2))
             End If
-            dt_titel.Rows.Add(srctl)
+            dt_titel.Rows.Add(rowTitel)
 
         Next
         titelUpdate()
@@ -208,7 +208,7 @@ Public Class DataBase
             dcdschema()
             Dim rowDcd As DataRow = dt_dcd.NewRow
             rowDcd("cd1") = cdneu.cdid
-            rowDcd("cd2") = trackid
+            rowDcd("cd2") = newcdid
             dt_dcd.Rows.Add(rowDcd)
             dcdUpdate()
         End If
@@ -244,7 +244,7 @@ Public Class DataBase
     ''' <summary>
     ''' Returns the artist id. More than one match counts as an error and gives -1.
     ''' </summary>
-    Function interpretid(ByVal cdi As String) As Long
+    Function interpretid(ByVal name As String) As Long
         'generiert die id für einen interpreten. Im zweifel wird ein neuer angelegt
         Dim eint() As DataRow
         Dim vg As String
@@ -255,7 +255,7 @@ Public Class DataBase
         ' Makes the match ignore case, so "abba" finds "ABBA". Quotes are doubled for the filter
         ' expression.
         dt_interpret.CaseSensitive = False
-        vg = cdi.Replace("'", "''")
+        vg = name.Replace("'", "''")
         vg = "interpret = '" & vg & "'"
         eint = dt_interpret.Select(vg)
         If eint.Length = 1 Then
@@ -263,13 +263,13 @@ Public Class DataBase
             Exit Function
         ElseIf eint.Length = 0 Then
             Dim rowint As DataRow = dt_interpret.NewRow
-            rowint("interpret") = cdi
+            rowint("interpret") = name
             dt_interpret.Rows.Add(rowint)
 
             interpretUpdate()
             ' The recursive call reads back the id the database just assigned, and now finds
             ' exactly one row.
-            interpretid = interpretid(cdi)
+            interpretid = interpretid(name)
             Exit Function
         Else
             MsgBox("Schwerwiegender Datenbankfehler")

@@ -35,14 +35,9 @@ Public Class main
         Dim lok_path As String
         lok_path = System.Environment.SystemDirectory
 
-        Dim b As Boolean
-        b = My.Computer.FileSystem.FileExists(lok_path & "\uFREEDB.ocx")
-        If b = False Then
+        If Not My.Computer.FileSystem.FileExists(lok_path & "\uFREEDB.ocx") Then
             Dim myfile As New FileStream(lok_path & "\uFREEDB.ocx", FileMode.CreateNew)
-            Dim fileByte() As Byte
-
-            fileByte = New Byte(My.Resources.uFREEDB.Length - 1) {}
-            My.Resources.uFREEDB.CopyTo(fileByte, 0)
+            Dim fileByte() As Byte = My.Resources.uFREEDB
             myfile.Write(fileByte, 0, fileByte.Length)
             myfile.Close()
 
@@ -108,9 +103,7 @@ Public Class main
 
         If Savenewdb.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim myfile As New FileStream(Savenewdb.FileName, FileMode.CreateNew)
-            Dim fileBytes() As Byte
-            fileBytes = New Byte(My.Resources.cdbase.Length - 1) {}
-            My.Resources.cdbase.CopyTo(fileBytes, 0)
+            Dim fileBytes() As Byte = My.Resources.cdbase
             myfile.Write(fileBytes, 0, fileBytes.Length)
             myfile.Close()
         End If
@@ -208,10 +201,10 @@ ex:
         Next
         db.titelUpdate()
 
-        Dim lark As DataRow()
+        Dim cdrows As DataRow()
         ' This relies on dt_cd holding the selected CD's row, which tv_AfterSelect loaded.
-        lark = db.dt_cd.Select("id=" & thiscd)
-        lark(0).Delete()
+        cdrows = db.dt_cd.Select("id=" & thiscd)
+        cdrows(0).Delete()
         db.cdUpdate()
 
         tv_neu(display.cd)
@@ -281,7 +274,7 @@ ex:
         lv_titel.Items.Clear()
         marker = Nothing
 
-        Dim tNd, e As TreeNode
+        Dim tNd, child As TreeNode
         Dim str As String
         Select Case art
             Case display.cd
@@ -330,8 +323,8 @@ ex:
                         str = db.dt_sql.Rows(x).Item("album")
                         str = str.PadRight(45) & db.dt_sql.Rows(x).Item("interpret")
                         tNd = tv.Nodes.Item(a)
-                        e = tNd.Nodes.Add(str)
-                        e.Tag = db.dt_sql.Rows(x).Item("id")
+                        child = tNd.Nodes.Add(str)
+                        child.Tag = db.dt_sql.Rows(x).Item("id")
                     Next
                 Next
                 tv.EndUpdate()
@@ -342,25 +335,25 @@ ex:
 
                 ' The artist view puts the artist first, padded to 35 characters.
                 db.sql("SELECT cd.id, interpret.interpret, cd.album FROM (cd RIGHT OUTER JOIN interpret ON cd.interpret = interpret.id) WHERE (cd.album <> '')")
-                Dim i2 As Data.DataTable = db.dt_sql.Copy()
+                Dim merged As Data.DataTable = db.dt_sql.Copy()
                 ' With showsampler, CDs are also listed under each track artist, once per CD and
                 ' artist. Merge appends those rows, and the sorted view then interleaves them by
                 ' artist and album.
                 If My.Settings.showsampler Then
                     db.sql("SELECT DISTINCT cd.id, interpret.interpret, cd.album FROM ((titel INNER JOIN cd ON titel.cdid = cd.id) LEFT OUTER JOIN interpret ON titel.interpret = interpret.id) WHERE (interpret.interpret <> '')")
-                    i2.Merge(db.dt_sql, True)
+                    merged.Merge(db.dt_sql, True)
                 End If
 
-                Dim ds As New System.Data.DataView(i2)
-                ds.Sort = "interpret,album"
+                Dim dv As New System.Data.DataView(merged)
+                dv.Sort = "interpret,album"
                 Dim i As SByte = 0
                 Dim x As Integer
                 tv.BeginUpdate()
-                For x = 0 To ds.Count - 1
-                    str = ds.Item(x).Item("interpret")
-                    str = str.PadRight(35) & ds.Item(x).Item("album")
+                For x = 0 To dv.Count - 1
+                    str = dv.Item(x).Item("interpret")
+                    str = str.PadRight(35) & dv.Item(x).Item("album")
                     tNd = tv.Nodes.Add(str)
-                    tNd.Tag = ds.Item(x).Item("id")
+                    tNd.Tag = dv.Item(x).Item("id")
                     If i = -1 Then tNd.BackColor = Color.LightGray
                     i = -1 - i
                 Next
@@ -400,11 +393,11 @@ ex:
                         ' the latter once per CD and artist.
                         ' The merged table replaces dt_sql so the loop below reads both.
                         db.sql("SELECT cd.id, interpret.interpret, cd.album FROM (cd RIGHT OUTER JOIN interpret ON cd.interpret = interpret.id) WHERE (cd.album <> '') AND (" & strsql & ")")
-                        Dim i2 As Data.DataTable = db.dt_sql.Copy()
+                        Dim merged As Data.DataTable = db.dt_sql.Copy()
                         db.sql("SELECT DISTINCT cd.id, interpret.interpret, cd.album FROM ((titel RIGHT OUTER JOIN interpret ON titel.interpret = interpret.id) LEFT OUTER JOIN cd ON titel.cdid = cd.id) WHERE (cd.album <> '') AND (" & strsql & ")")
-                        i2.Merge(db.dt_sql, True)
+                        merged.Merge(db.dt_sql, True)
                         db.dt_sql.Clear()
-                        db.dt_sql = i2.Copy
+                        db.dt_sql = merged.Copy
                     Case filtercd.sopten.Status
                         Dim strsql As String = "cd.status  LIKE '%" & sval & "%'"
                         If filtercd.match = True Then
