@@ -1,6 +1,6 @@
 Imports EasyCDBase.My
 
-''' <summary>The catalogue's jobs in the main window, on a new catalogue each.</summary>
+''' <summary>What the main window does with the catalogue, on a new catalogue each.</summary>
 Public Class CatalogueTests
     Implements IDisposable
 
